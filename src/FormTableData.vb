@@ -75,7 +75,7 @@ Public Class FormTableData
         表.Read参照表(TsvText, 列数NumericUpDown1.Value)
     End Sub
 
-    Private Function 列数算出(txt As String) As Integer
+    Friend Shared Function 列数算出(txt As String) As Integer
         Dim lines() As String = Split(txt, vbCrLf)
         If lines.Length = 0 Then Return 0
         Dim max = 0

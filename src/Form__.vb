@@ -545,6 +545,91 @@ Public Class Form作業
         If Str付加 <> "" Then txt = 上下付加(txt, Str付加, liClass)
         Return txt
     End Function
+    ''' <summary>
+    ''' Builds the table from CRLF rows of tab-separated cells with the table window's options. An
+    ''' empty cell is folded into the nearest written cell on its left with 横連結 (colspan), else
+    ''' into the written cell above it in a 縦連結 column (rowspan).
+    ''' </summary>
+    Public Function MakeHtmlTable() As String
+        Dim txt As String = 文字参照変換(GetText())
+        Dim 表 As New ClassDATA
+        表.Read参照表(txt, Global.ClipHtml.FormTableData.列数算出(txt))
+        Dim 行数 As Integer = 表.行数
+        Dim 列数 As Integer = 表.列数
+        Dim 縦連結列(列数 - 1) As Boolean
+        If My.Settings.縦連結 Then 縦連結列set(縦連結列)
+        ' 0 marks a covered cell, which is not written.
+        Dim colspan(行数 - 1, 列数 - 1) As Integer
+        Dim rowspan(行数 - 1, 列数 - 1) As Integer
+        ' The row of the written cell that a vertical run in each column extends, or -1.
+        Dim 縦起点(列数 - 1) As Integer
+        For c As Integer = 0 To 列数 - 1
+            縦起点(c) = -1
+        Next
+        For r As Integer = 0 To 行数 - 1
+            Dim 左 As Integer = -1
+            For c As Integer = 0 To 列数 - 1
+                Dim 空 As Boolean = 表.Item(r, c) = ""
+                If 空 AndAlso My.Settings.横連結 AndAlso 左 >= 0 Then
+                    colspan(r, 左) += 1
+                    縦起点(c) = -1
+                ElseIf 空 AndAlso 縦連結列(c) AndAlso r > 0 AndAlso 縦起点(c) >= 0 Then
+                    rowspan(縦起点(c), c) += 1
+                Else
+                    colspan(r, c) = 1
+                    rowspan(r, c) = 1
+                    左 = c
+                    縦起点(c) = r
+                End If
+            Next
+        Next
+
+        Dim os As New HtmlTag
+        os.TagClass("table", If(My.Settings.table_Class名, My.Settings.cn_table, ""))
+        os.CrLf()
+        For r As Integer = 0 To 行数 - 1
+            Dim trClass As String = ""
+            If My.Settings.tr_Class名 Then
+                trClass = My.Settings.cn_tr
+                If My.Settings.tr_連番化 Then trClass &= (r + 1)
+            End If
+            os.Tab()
+            os.TagClass("tr", trClass)
+            If Not My.Settings.tr一行化 Then os.CrLf()
+            For c As Integer = 0 To 列数 - 1
+                If colspan(r, c) = 0 Then Continue For
+                Dim tag As String = "td"
+                Dim cellClass As String = ""
+                If r = 0 AndAlso My.Settings.先頭行はth Then
+                    tag = "th"
+                    If My.Settings.th0_Class名 Then
+                        cellClass = My.Settings.cn_th0
+                        If My.Settings.th0_連番化 Then cellClass &= (c + 1)
+                    End If
+                ElseIf c = 0 AndAlso My.Settings.td_左端はth Then
+                    tag = "th"
+                    If My.Settings.th_Class名 Then cellClass = My.Settings.cn_th
+                ElseIf My.Settings.td_Class名 Then
+                    cellClass = My.Settings.cn_td
+                    If My.Settings.td_連番化 Then cellClass &= (c + 1)
+                End If
+                Dim span As String = ""
+                If colspan(r, c) > 1 Then span &= " colspan=""" & colspan(r, c) & """"
+                If rowspan(r, c) > 1 Then span &= " rowspan=""" & rowspan(r, c) & """"
+                If Not My.Settings.tr一行化 Then os.Tab(2)
+                os.TagClass(tag, cellClass, span)
+                os.Add(表.Item(r, c))
+                os.Tag("/" & tag)
+                If Not My.Settings.tr一行化 Then os.CrLf()
+            Next
+            If Not My.Settings.tr一行化 Then os.Tab()
+            os.Tag("/tr")
+            os.CrLf()
+        Next
+        os.Tag("/table")
+        os.CrLf()
+        Return os.ToString
+    End Function
 
     Sub Open_br()
         CloseOtherForm()

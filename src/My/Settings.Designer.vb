@@ -250,7 +250,7 @@ Namespace My
         
         <Global.System.Configuration.UserScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("Tab")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("TAB記号")>  _
         Public Property gn区切文字() As String
             Get
                 Return CType(Me("gn区切文字"),String)
