@@ -154,6 +154,13 @@ Public Class Form作業
     Private Sub Form作業_Deactivate(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Deactivate
         Module1.WhenDeactive()
     End Sub
+    Private Sub Form作業_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
+        ' Back from another program: take up the text it put on the clipboard.
+        If Module1.外部actived Then
+            Module1.外部actived = False
+            Text更新()
+        End If
+    End Sub
 #End Region
 #End Region
 

@@ -1,0 +1,75 @@
+Imports System.Collections.Concurrent
+Imports System.Threading
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Runs the program's forms on one thread, as the program does: My.Forms keeps a default instance
+''' per thread, so every test reaches the same Form作業.
+''' </summary>
+Public Module UI
+    Private ReadOnly work As New BlockingCollection(Of Action)
+    Private uiThread As Thread
+
+    Public Sub Run(ByVal job As Action)
+        If uiThread Is Nothing Then
+            uiThread = New Thread(Sub()
+                                      For Each a As Action In work.GetConsumingEnumerable()
+                                          a()
+                                      Next
+                                  End Sub)
+            uiThread.IsBackground = True
+            uiThread.SetApartmentState(ApartmentState.STA)
+            uiThread.Start()
+        End If
+        Dim failure As Exception = Nothing
+        Dim done As New ManualResetEventSlim
+        work.Add(Sub()
+                     Try
+                         job()
+                     Catch ex As Exception
+                         failure = ex
+                     Finally
+                         done.Set()
+                     End Try
+                 End Sub)
+        done.Wait()
+        If failure IsNot Nothing Then Throw New Exception(failure.Message, failure)
+    End Sub
+
+    ''' <summary>Processes window messages and timers until the condition holds or 5 s pass.</summary>
+    Public Function WaitFor(ByVal condition As Func(Of Boolean)) As Boolean
+        Dim sw As Diagnostics.Stopwatch = Diagnostics.Stopwatch.StartNew()
+        Do
+            Application.DoEvents()
+            If condition() Then Return True
+            Thread.Sleep(10)
+        Loop While sw.ElapsedMilliseconds < 5000
+        Return False
+    End Function
+
+    ''' <summary>Answers the next modal window of type T, as a user would, once it is up.</summary>
+    Public Sub Answer(Of T As Form)(ByVal reply As Action(Of T))
+        Dim timer As New Windows.Forms.Timer With {.Interval = 50}
+        AddHandler timer.Tick, Sub()
+                                   For Each f As Form In Application.OpenForms
+                                       If TypeOf f Is T AndAlso f.Visible Then
+                                           timer.Stop()
+                                           reply(DirectCast(f, T))
+                                           Exit For
+                                       End If
+                                   Next
+                               End Sub
+        timer.Start()
+    End Sub
+
+    ''' <summary>The main window, shown, with an empty text and the settings at their defaults.</summary>
+    Public Function Main() As Form作業
+        Dim fm As Form作業 = My.Forms.Form作業
+        If Not fm.Visible Then fm.Show()
+        fm.TextBox1.Text = ""
+        My.Settings.Reset()
+        Module1.MyClipedStr = Nothing
+        Return fm
+    End Function
+End Module
