@@ -25,6 +25,7 @@ Public Class FormTableData
         If 列数 = 0 Then 列数 = 1
         列数NumericUpDown1.Value = 列数
         表.Read参照表(TsvText, 列数)
+        表結合()
         ' Loading adds rows and fires RowsAdded, which shows the button, so it is hidden again
         ' until the user edits.
         Button適用.Visible = False
@@ -73,6 +74,19 @@ Public Class FormTableData
         ' cells are dropped and missing ones become "".
         TsvText = 表.保存()
         表.Read参照表(TsvText, 列数NumericUpDown1.Value)
+        表結合()
+    End Sub
+
+    ''' <summary>
+    ''' Binds the grid to the table anew. Under Mono the grid does not take up the columns that
+    ''' Read参照表 makes, and binding fails while the columns size themselves to their cells.
+    ''' </summary>
+    Private Sub 表結合()
+        Dim mode As DataGridViewAutoSizeColumnsMode = DataGridView1.AutoSizeColumnsMode
+        DataGridView1.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.None
+        DataGridView1.DataSource = Nothing
+        DataGridView1.DataSource = 表.Dt
+        DataGridView1.AutoSizeColumnsMode = mode
     End Sub
 
     Friend Shared Function 列数算出(txt As String) As Integer

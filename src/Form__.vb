@@ -580,8 +580,10 @@ Public Class Form作業
                 If 空 AndAlso My.Settings.横連結 AndAlso 左 >= 0 Then
                     colspan(r, 左) += 1
                     縦起点(c) = -1
-                ElseIf 空 AndAlso 縦連結列(c) AndAlso r > 0 AndAlso 縦起点(c) >= 0 Then
+                ElseIf 空 AndAlso 縦連結列(c) AndAlso r > 0 AndAlso 縦起点(c) >= 0 AndAlso colspan(縦起点(c), c) = 1 Then
+                    ' Only a single-column cell grows down, and no cell on the right spans over this one.
                     rowspan(縦起点(c), c) += 1
+                    左 = -1
                 Else
                     colspan(r, c) = 1
                     rowspan(r, c) = 1

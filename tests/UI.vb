@@ -63,13 +63,33 @@ Public Module UI
         timer.Start()
     End Sub
 
-    ''' <summary>The main window, shown, with an empty text and the settings at their defaults.</summary>
+    ''' <summary>
+    ''' The main window, shown alone, with an empty text, no clipboard text, no own copy and the
+    ''' settings at their defaults.
+    ''' </summary>
     Public Function Main() As Form作業
         Dim fm As Form作業 = My.Forms.Form作業
         If Not fm.Visible Then fm.Show()
-        fm.TextBox1.Text = ""
+        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            If f IsNot fm Then f.Close()
+        Next
+        Application.DoEvents()
         My.Settings.Reset()
+        Module設定.Folder_settings確保()
         Module1.MyClipedStr = Nothing
+        Clipboard.Clear()
+        fm.TextBox1.Text = ""
         Return fm
     End Function
+
+    ''' <summary>The open window of type T.</summary>
+    Public Function Open(Of T As Form)() As T
+        Return Application.OpenForms.OfType(Of T)().Single()
+    End Function
+
+    ''' <summary>Raises a protected event method of a control, as Windows does for a user.</summary>
+    Public Sub Raise(ByVal c As Control, ByVal method As String, ByVal e As EventArgs)
+        c.GetType().GetMethod(method, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance,
+                              Nothing, {e.GetType()}, Nothing).Invoke(c, {e})
+    End Sub
 End Module

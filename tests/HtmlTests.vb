@@ -1,0 +1,87 @@
+Public Class HtmlTests
+    ''' <summary>Waits for the result window to show the given markup, then checks the clipboard.</summary>
+    Private Shared Sub AssertResult(ByVal html As String)
+        Assert.True(UI.WaitFor(Function() Module1.Form_結果isOpen AndAlso Module1.Form_結果.TextBox1.Text = html),
+                    If(Module1.Form_結果isOpen, Module1.Form_結果.TextBox1.Text, "no result window"))
+        Assert.Equal(html, Clipboard.GetText())
+    End Sub
+
+    <Fact>
+    Public Sub BrWithWrapperClassLineStartAndTag()
+        UI.Run(Sub()
+                   Dim fm As Form作業 = UI.Main()
+                   fm.TextBox1.Text = "a" & vbCrLf & " b"
+                   fm.Button_BR.PerformClick()
+                   AssertResult("a<br>" & vbCrLf & " b<br>")
+                   Dim br As Form_BR = UI.Open(Of Form_BR)()
+                   Assert.Equal(2, br.ComboBox_BR種別.Items.Count)
+                   br.RadioButton_div付加.Checked = True
+                   br.TextBox_Class名.Text = "c"
+                   br.CheckBox_先頭空白.Checked = True
+                   br.ComboBox_BR種別.SelectedIndex = 1
+                   AssertResult("<div class=""c"">" & vbCrLf & "　a<br />" & vbCrLf & "　b<br />" & vbCrLf & "</div>" & vbCrLf)
+                   br.CheckBox_Class名.Checked = False
+                   br.RadioButton_p付加.Checked = True
+                   AssertResult("<p>" & vbCrLf & "　a<br />" & vbCrLf & "　b<br />" & vbCrLf & "</p>" & vbCrLf)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub PAndLiWithClassesAndEscaping()
+        UI.Run(Sub()
+                   Dim fm As Form作業 = UI.Main()
+                   fm.TextBox1.Text = "a&b" & vbCrLf & """<c>""①"
+                   UI.Raise(fm, "OnKeyDown", New KeyEventArgs(Keys.Control Or Keys.P))
+                   AssertResult("<p>a&amp;b</p>" & vbCrLf & "<p>&quot;&lt;c&gt;&quot;&#9312;</p>")
+                   Dim p As Form_p = UI.Open(Of Form_p)()
+                   p.CheckBox_div付加.Checked = True
+                   p.TextBox_Class名.Text = "c"
+                   AssertResult("<div class=""c"">" & vbCrLf & "<p>a&amp;b</p>" & vbCrLf & "<p>&quot;&lt;c&gt;&quot;&#9312;</p>" & vbCrLf & "</div>" & vbCrLf)
+
+                   fm.TextBox1.Text = "x" & vbCrLf & "y"
+                   fm.Button_LI.PerformClick()
+                   Assert.Empty(Application.OpenForms.OfType(Of Form_p)())
+                   AssertResult("<li>x</li>" & vbCrLf & "<li>y</li>")
+                   Dim li As Form_LI = UI.Open(Of Form_LI)()
+                   li.RadioButton_ol.Checked = True
+                   li.TextBox_Class名.Text = "n"
+                   AssertResult("<ol class=""n"">" & vbCrLf & "<li>x</li>" & vbCrLf & "<li>y</li>" & vbCrLf & "</ol>" & vbCrLf)
+                   li.CheckBox_liクラス名有り.Checked = False
+                   li.RadioButton_ul.Checked = True
+                   AssertResult("<ul>" & vbCrLf & "<li>x</li>" & vbCrLf & "<li>y</li>" & vbCrLf & "</ul>" & vbCrLf)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ResultWindowCopiesBrowsesAndSavesTheStyle()
+        UI.Run(Sub()
+                   Dim fm As Form作業 = UI.Main()
+                   fm.TextBox1.Text = "a"
+                   fm.Button_BR.PerformClick()
+                   AssertResult("a<br>")
+                   Dim result As Form結果表示 = Module1.Form_結果
+                   Clipboard.SetText("other")
+                   result.Buttonコピー.PerformClick()
+                   Assert.Equal("a<br>", Clipboard.GetText())
+
+                   ' The style editor saves styles/br.txt, which the browser view puts in its page.
+                   result.Button_style.PerformClick()
+                   Dim style As FormStyle = UI.Open(Of FormStyle)()
+                   style.Activate()
+                   style.TextBox1.Focus()
+                   Assert.True(UI.WaitFor(Function() style.TextBox1.Focused))
+                   style.TextBox1.Text = "p>br{color:red}"
+                   style.Button更新.PerformClick()
+                   Assert.Equal("p>br{color:red}", IO.File.ReadAllText(Module1.StyleGetPath("br")))
+                   Assert.False(style.Button更新.Visible)
+
+                   result.Buttonブラウザ表示.PerformClick()
+                   Dim page As String = IO.File.ReadAllText(Module1.GetStylePath("sample.html"))
+                   Assert.Contains("<title>br</title>", page)
+                   Assert.Contains("<style>" & vbLf & "p>br{color:red}", page)
+                   Assert.Contains("a<br>", page)
+                   Assert.Contains("<pre>p&gt;br{color:red}</pre>", page)
+                   IO.File.Delete(Module1.StyleGetPath("br"))
+               End Sub)
+    End Sub
+End Class
