@@ -6,6 +6,9 @@ Partial Module Module1
     Public Form_結果isOpen As Boolean = False
 
     Public Sub Form結果open(ByVal fm As Form, ByVal html As String, ByVal tagName As String)
+        ' Mono does not close an owned form along with its owner, so a window left behind by a
+        ' closed option window is closed here.
+        If Form_結果isOpen AndAlso Form_結果.Owner IsNot fm Then Form_結果.Close()
         If Not Form_結果isOpen Then
             Form_結果 = New Form結果表示
             Form_結果isOpen = True

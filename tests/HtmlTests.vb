@@ -43,6 +43,8 @@ Public Class HtmlTests
                    Assert.Empty(Application.OpenForms.OfType(Of Form_p)())
                    AssertResult("<li>x</li>" & vbCrLf & "<li>y</li>")
                    Dim li As Form_LI = UI.Open(Of Form_LI)()
+                   ' The result window belongs to the open option window, not to the closed one.
+                   Assert.Same(li, Module1.Form_結果.Owner)
                    li.RadioButton_ol.Checked = True
                    li.TextBox_Class名.Text = "n"
                    AssertResult("<ol class=""n"">" & vbCrLf & "<li>x</li>" & vbCrLf & "<li>y</li>" & vbCrLf & "</ol>" & vbCrLf)
@@ -75,7 +77,10 @@ Public Class HtmlTests
                    Assert.Equal("p>br{color:red}", IO.File.ReadAllText(Module1.StyleGetPath("br")))
                    Assert.False(style.Button更新.Visible)
 
+                   Dim record As String = UI.OpenerRecord()
                    result.Buttonブラウザ表示.PerformClick()
+                   Assert.True(UI.WaitFor(Function() IO.File.Exists(record)))
+                   Assert.Equal(Module1.GetStylePath("sample.html"), IO.File.ReadAllText(record).TrimEnd())
                    Dim page As String = IO.File.ReadAllText(Module1.GetStylePath("sample.html"))
                    Assert.Contains("<title>br</title>", page)
                    Assert.Contains("<style>" & vbLf & "p>br{color:red}", page)

@@ -31,6 +31,39 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
+    Public Sub HelpButtonOpensTheHelpPage()
+        UI.Run(Sub()
+                   Dim fm As Form作業 = UI.Main()
+                   Dim record As String = UI.OpenerRecord()
+                   fm.Button_Help.PerformClick()
+                   Assert.True(UI.WaitFor(Function() IO.File.Exists(record)))
+                   Dim page As String = IO.File.ReadAllText(record).TrimEnd()
+                   Assert.Equal(IO.Path.Combine(My.Application.Info.DirectoryPath, "doc", "help.html"), page)
+                   Assert.Contains("Ctrl+T", IO.File.ReadAllText(page))
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub FontSettingChangesTheTextBoxFont()
+        UI.Run(Sub()
+                   Dim fm As Form作業 = UI.Main()
+                   UI.Answer(Of Form設定)(Sub(d)
+                                             ' The font dialog is answered with a 14 pt font.
+                                             UI.Answer(Function(f) f.GetType().Name = "DialogForm",
+                                                       Sub(f)
+                                                           d.FontDialog1.Font = New Drawing.Font(Drawing.FontFamily.GenericSerif, 14)
+                                                           f.DialogResult = DialogResult.OK
+                                                       End Sub)
+                                             d.Button_TextFont.PerformClick()
+                                             Assert.Equal(d.FontDialog1.Font.Name & ",14", d.Button_TextFont.Text)
+                                             d.Button_OK.PerformClick()
+                                         End Sub)
+                   fm.O_設定ToolStripMenuItem.PerformClick()
+                   Assert.Equal(14, fm.TextBox1.Font.Size)
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub TextConversionsReplaceTheSelectionOrTheWholeTextAndCopyIt()
         UI.Run(Sub()
                    Dim fm As Form作業 = UI.Main()
@@ -102,6 +135,7 @@ Public Class MainWindowTests
         UI.Run(Sub()
                    Dim fm As Form作業 = UI.Main()
                    fm.TextBox1.Text = "old"
+                   UI.FocusAway()
                    UI.Raise(fm, "OnDeactivate", EventArgs.Empty)
                    Clipboard.SetText("new")
                    UI.Raise(fm, "OnActivated", EventArgs.Empty)
@@ -110,6 +144,7 @@ Public Class MainWindowTests
                    ' A conversion's own copy does not come back.
                    fm.大文字化abcToolStripMenuItem.PerformClick()
                    fm.TextBox1.Text = "kept"
+                   UI.FocusAway()
                    UI.Raise(fm, "OnDeactivate", EventArgs.Empty)
                    UI.Raise(fm, "OnActivated", EventArgs.Empty)
                    Assert.Equal("kept", fm.TextBox1.Text)

@@ -33,8 +33,8 @@ Public Class PresetTests
                    My.Settings.設定名 = "other"
                    Load(table, "t1")
                    Assert.Equal("cell", My.Settings.cn_td)
+                   Assert.Equal("cell", table.TextBox_td.Text)
                    Assert.Equal("t1", My.Settings.設定名)
-                   IO.File.Delete(PresetPath("t1"))
                End Sub)
     End Sub
 
@@ -54,7 +54,6 @@ Public Class PresetTests
                        Assert.Equal(If(yes, 20, 1), IO.File.ReadAllLines(PresetPath("t2")).Length)
                    Next
                    Assert.Equal("t2", My.Settings.設定名)
-                   IO.File.Delete(PresetPath("t2"))
                End Sub)
     End Sub
 
@@ -73,7 +72,6 @@ Public Class PresetTests
                    Load(UI.Open(Of Form_table)(), "short")
                    Assert.True(shown)
                    Assert.Equal("before", My.Settings.設定名)
-                   IO.File.Delete(PresetPath("short"))
                End Sub)
     End Sub
 

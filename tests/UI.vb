@@ -33,7 +33,7 @@ Public Module UI
                          done.Set()
                      End Try
                  End Sub)
-        done.Wait()
+        If Not done.Wait(TimeSpan.FromMinutes(2)) Then Throw New TimeoutException("the program's window thread is stuck")
         If failure IsNot Nothing Then Throw New Exception(failure.Message, failure)
     End Sub
 
@@ -50,12 +50,16 @@ Public Module UI
 
     ''' <summary>Answers the next modal window of type T, as a user would, once it is up.</summary>
     Public Sub Answer(Of T As Form)(ByVal reply As Action(Of T))
+        Answer(Function(f) TypeOf f Is T, Sub(f) reply(DirectCast(f, T)))
+    End Sub
+
+    Public Sub Answer(ByVal isIt As Func(Of Form, Boolean), ByVal reply As Action(Of Form))
         Dim timer As New Windows.Forms.Timer With {.Interval = 50}
         AddHandler timer.Tick, Sub()
                                    For Each f As Form In Application.OpenForms
-                                       If TypeOf f Is T AndAlso f.Visible Then
+                                       If isIt(f) AndAlso f.Visible Then
                                            timer.Stop()
-                                           reply(DirectCast(f, T))
+                                           reply(f)
                                            Exit For
                                        End If
                                    Next
@@ -64,8 +68,8 @@ Public Module UI
     End Sub
 
     ''' <summary>
-    ''' The main window, shown alone, with an empty text, no clipboard text, no own copy and the
-    ''' settings at their defaults.
+    ''' The main window, shown alone, with an empty text, no clipboard text, no own copy, no presets
+    ''' and the settings at their defaults.
     ''' </summary>
     Public Function Main() As Form作業
         Dim fm As Form作業 = My.Forms.Form作業
@@ -76,11 +80,44 @@ Public Module UI
         Application.DoEvents()
         My.Settings.Reset()
         Module設定.Folder_settings確保()
+        ' A preset left by a failed test would bring up an unanswered overwrite question.
+        For Each f As String In IO.Directory.GetFiles(Module設定.Folder_settings)
+            IO.File.Delete(f)
+        Next
         Module1.MyClipedStr = Nothing
         Clipboard.Clear()
         fm.TextBox1.Text = ""
         Return fm
     End Function
+
+    ''' <summary>
+    ''' Puts a test's xdg-open first on PATH, which writes down the file that the program hands it
+    ''' instead of opening it, and returns the path of that record.
+    ''' </summary>
+    Public Function OpenerRecord() As String
+        Dim dir As String = IO.Path.Combine(IO.Path.GetTempPath(), "cliphtml-tests")
+        Dim record As String = IO.Path.Combine(dir, "opened.txt")
+        If Not Environment.GetEnvironmentVariable("PATH").StartsWith(dir & ":") Then
+            IO.Directory.CreateDirectory(dir)
+            IO.File.WriteAllText(IO.Path.Combine(dir, "xdg-open"), "#!/bin/sh" & vbLf & "echo ""$1"" > """ & record & """" & vbLf)
+            Diagnostics.Process.Start("chmod", "+x " & IO.Path.Combine(dir, "xdg-open")).WaitForExit()
+            Environment.SetEnvironmentVariable("PATH", dir & ":" & Environment.GetEnvironmentVariable("PATH"))
+        End If
+        IO.File.Delete(record)
+        Return record
+    End Function
+
+    Private Declare Function XOpenDisplay Lib "libX11.so.6" (ByVal name As IntPtr) As IntPtr
+    Private Declare Function XSetInputFocus Lib "libX11.so.6" (ByVal display As IntPtr, ByVal focus As IntPtr, ByVal revertTo As Integer, ByVal time As IntPtr) As Integer
+    Private Declare Function XCloseDisplay Lib "libX11.so.6" (ByVal display As IntPtr) As Integer
+
+    ''' <summary>Moves the X input focus away from the program, as switching to another program does.</summary>
+    Public Sub FocusAway()
+        Dim display As IntPtr = XOpenDisplay(IntPtr.Zero)
+        XSetInputFocus(display, New IntPtr(1), 1, IntPtr.Zero)
+        XCloseDisplay(display)
+        Assert.True(WaitFor(Function() Form.ActiveForm Is Nothing), "the program kept the focus")
+    End Sub
 
     ''' <summary>The open window of type T.</summary>
     Public Function Open(Of T As Form)() As T
