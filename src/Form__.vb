@@ -144,6 +144,8 @@ Public Class Form作業
         If Module設定.Folder_settings = "" OrElse IO.Directory.Exists(Module設定.Folder_settings) = False Then
             Module設定.Folder_settings確保()
         End If
+        ' Mono gives a text box a context menu of its own, which would stand in front of ContextMenuStrip1.
+        TextBox1.ContextMenu = Nothing
         Button_BR.Select() 'テキストボックスのフォーカスは、せめて外しておきたい
     End Sub
 #End Region

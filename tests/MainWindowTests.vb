@@ -13,6 +13,10 @@ Public Class MainWindowTests
                    Assert.Equal("a" & vbCrLf & "bcdd", fm.TextBox1.Text)
                    fm.Button消去.PerformClick()
                    Assert.Equal("ClipHtml - 0 文字   0 行", fm.Text)
+                   ' A right-click on the text opens the program's menu.
+                   Dim rightClick As Message = Message.Create(fm.TextBox1.Handle, &H7B, fm.TextBox1.Handle, IntPtr.Zero)
+                   GetType(TextBox).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(fm.TextBox1, {rightClick})
+                   Assert.True(fm.ContextMenuStrip1.Visible)
                    fm.V_ToolStripMenuItem貼り付け.PerformClick()
                    Assert.Equal("d", fm.TextBox1.Text)
                    fm.C_消去ToolStripMenuItem1.PerformClick()
