@@ -42,6 +42,8 @@ Public Class FormTableData
         Try
             '削除位置
             Dim ix As Integer = DataGridView1.CurrentRow.Index
+            ' Mono opens the right-clicked cell for editing; its text is put back before the rows move.
+            DataGridView1.EndEdit()
             表.削除(ix)
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -52,6 +54,7 @@ Public Class FormTableData
         Try
             ' With no current row, CurrentRow is Nothing and the error is shown in a message box.
             Dim ix As Integer = DataGridView1.CurrentRow.Index
+            DataGridView1.EndEdit()
             表.挿入(ix)
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -79,11 +82,13 @@ Public Class FormTableData
 
     ''' <summary>
     ''' Binds the grid to the table anew. Under Mono the grid does not take up the columns that
-    ''' Read参照表 makes, and binding fails while the columns size themselves to their cells.
+    ''' Read参照表 makes, and binding fails while the columns size themselves to their cells; and the
+    ''' new row that it starts on the new-row line while the table is re-filled would become a row.
     ''' </summary>
     Private Sub 表結合()
         Dim mode As DataGridViewAutoSizeColumnsMode = DataGridView1.AutoSizeColumnsMode
         DataGridView1.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.None
+        BindingContext(表.Dt).CancelCurrentEdit()
         DataGridView1.DataSource = Nothing
         DataGridView1.DataSource = 表.Dt
         DataGridView1.AutoSizeColumnsMode = mode

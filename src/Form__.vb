@@ -210,7 +210,7 @@ Public Class Form作業
         ' Only the table job (規定処理 4) feeds the table data form here, while 適用 refreshes it for
         ' any job.
         If 規定処理 = 4 AndAlso IsOpenFormTableData Then
-            Me.FormTableData.TsvText = TextBox1.Text
+            Me.FormTableData.TsvText = GetCrLfText(TextBox1.Text)
             Me.FormTableData.Read表()
         End If
     End Sub
@@ -674,7 +674,7 @@ Public Class Form作業
             IsOpenFormTableData = True
             FormTableData = New FormTableData
             With FormTableData
-                .TsvText = Me.TextBox1.Text
+                .TsvText = GetCrLfText(Me.TextBox1.Text)
                 .Show()
             End With
         Else
@@ -863,11 +863,18 @@ Public Class Form作業
     Public Function GetText() As String
         With TextBox1
             If .SelectionLength = 0 Then
-                Return .Text
+                Return GetCrLfText(.Text)
             Else
-                Return .SelectedText
+                Return GetCrLfText(.SelectedText)
             End If
         End With
+    End Function
+    ''' <summary>
+    ''' The jobs read CrLf lines, but Mono's text box and the programs of this desktop end lines with
+    ''' LF alone, so a lone LF is read as CrLf.
+    ''' </summary>
+    Private Shared Function GetCrLfText(ByVal txt As String) As String
+        Return txt.Replace(vbCrLf, vbLf).Replace(vbLf, vbCrLf)
     End Function
     Private Overloads Sub DispText(ByVal txt As String)
         With TextBox1
@@ -887,7 +894,7 @@ Public Class Form作業
     End Sub
 
     Public Sub Disp文字数勘定()
-        Dim txt As String = TextBox1.Text
+        Dim txt As String = GetCrLfText(TextBox1.Text)
         Me.Text = "ClipHtml - " & txt.Length & " " & My.Resources.文字 & "   " & 行数勘定(txt) & " " & My.Resources.行
     End Sub
     ''' <summary>
@@ -1002,7 +1009,7 @@ Public Class Form作業
     End Sub
     Private Sub 適用()
         If IsOpenFormTableData Then
-            Me.FormTableData.TsvText = TextBox1.Text
+            Me.FormTableData.TsvText = GetCrLfText(TextBox1.Text)
             Me.FormTableData.Read表()
         End If
         結果表示()

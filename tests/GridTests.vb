@@ -9,11 +9,17 @@ Public Class GridTests
                    Dim cell = Function(r As Integer, c As Integer) CStr(grid.DataGridView1.Rows(r).Cells(c).Value)
                    Assert.Equal({"a", "b", "c", "d"}, {cell(0, 0), cell(0, 1), cell(1, 0), cell(1, 1)})
 
-                   grid.DataGridView1.CurrentCell = grid.DataGridView1.Rows(1).Cells(0)
+                   ' Under Mono a right-click leaves the clicked cell current and open for editing.
+                   Dim rightClick = Sub(r As Integer)
+                                        grid.DataGridView1.CurrentCell = grid.DataGridView1.Rows(r).Cells(0)
+                                        grid.DataGridView1.BeginEdit(True)
+                                    End Sub
+                   rightClick(1)
                    grid.行挿入AToolStripMenuItem.PerformClick()
                    Assert.Equal({"a", "", "c"}, {cell(0, 0), cell(1, 0), cell(2, 0)})
-                   grid.DataGridView1.CurrentCell = grid.DataGridView1.Rows(0).Cells(0)
+                   rightClick(0)
                    grid.行削除DToolStripMenuItem.PerformClick()
+                   Assert.Equal({"", "c"}, {cell(0, 0), cell(1, 0)})
                    grid.列数NumericUpDown1.Value = 3
                    grid.Button列数変更.PerformClick()
                    Assert.Equal(3, grid.DataGridView1.Columns.Count)

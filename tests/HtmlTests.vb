@@ -27,6 +27,18 @@ Public Class HtmlTests
     End Sub
 
     <Fact>
+    Public Sub LinesEndedByLfAloneAreLines()
+        UI.Run(Sub()
+                   Dim fm As Form作業 = UI.Main()
+                   Clipboard.SetText("a" & vbLf & "b")
+                   fm.ButtonClip貼り付け.PerformClick()
+                   Assert.Equal("ClipHtml - 4 文字   2 行", fm.Text)
+                   fm.Button_BR.PerformClick()
+                   AssertResult("a<br>" & vbCrLf & "b<br>")
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub PAndLiWithClassesAndEscaping()
         UI.Run(Sub()
                    Dim fm As Form作業 = UI.Main()
@@ -80,8 +92,10 @@ Public Class HtmlTests
                    Dim record As String = UI.OpenerRecord()
                    result.Buttonブラウザ表示.PerformClick()
                    Assert.True(UI.WaitFor(Function() IO.File.Exists(record)))
-                   Assert.Equal(Module1.GetStylePath("sample.html"), IO.File.ReadAllText(record).TrimEnd())
-                   Dim page As String = IO.File.ReadAllText(Module1.GetStylePath("sample.html"))
+                   ' xdg-open gets a path of this desktop, which MONO_IOMAP does not map for it.
+                   Dim handed As String = IO.File.ReadAllText(record).TrimEnd()
+                   Assert.Equal(IO.Path.Combine(My.Application.Info.DirectoryPath, "styles", "sample.html"), handed)
+                   Dim page As String = IO.File.ReadAllText(handed)
                    Assert.Contains("<title>br</title>", page)
                    Assert.Contains("<style>" & vbLf & "p>br{color:red}", page)
                    Assert.Contains("a<br>", page)

@@ -119,7 +119,10 @@ Public Class MainWindowTests
                    UI.Answer(Of Form行番号付加)(Sub(d)
                                                   Assert.Equal(6, d.ComboBox区切り文字.Items.Count)
                                                   d.NumericUpDown_開始番号.Value = 9
-                                                  d.ComboBox数字フォーマット.Text = "00"
+                                                  ' Typed key by key; the first key matches a list item.
+                                                  d.ComboBox数字フォーマット.Text = ""
+                                                  d.ComboBox数字フォーマット.SelectedText = "0"
+                                                  d.ComboBox数字フォーマット.SelectedText = "0"
                                                   d.ComboBox区切り文字.Text = "スペース"
                                                   d.ButtonOK.PerformClick()
                                               End Sub)
