@@ -64,6 +64,9 @@ Public Class Form_table
     End Sub
 
     Private Sub Visible表示()
+        ' The checkboxes set in InitializeComponent call this before the boxes are on the form, and
+        ' Mono gives a box made visible then a window of its own outside the form; Load calls it.
+        If Not IsHandleCreated Then Exit Sub
         ' The checkbox caption shows how the opening tag continues: class=" when a class name
         ' follows, > when it doesn't.
         Dim vi As Boolean = CheckBox_table.Checked

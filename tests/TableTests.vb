@@ -29,6 +29,29 @@ Public Class TableTests
     End Sub
 
     <Fact>
+    Public Sub TickedClassBoxesShowOnTheWindowAndGoIntoTheMarkup()
+        UI.Run(Sub()
+                   Dim fm As Form作業 = UI.Main()
+                   fm.TextBox1.Text = "a" & vbTab & "b" & vbCrLf & "c" & vbTab & "d"
+                   fm.Button_table.PerformClick()
+                   Dim t As Form_table = UI.Open(Of Form_table)()
+                   For Each tick As CheckBox In {t.CheckBox_tr, t.CheckBox先頭行はth, t.CheckBox_th, t.CheckBox_td}
+                       tick.Checked = True
+                   Next
+                   ' Each box shows on the window where the layout puts it, as the table's own box does.
+                   Dim onScreen = Function(c As Control) New Drawing.Size(c.PointToScreen(Drawing.Point.Empty))
+                   For Each box As TextBox In {t.TextBox_tr, t.TextBox_th0, t.TextBox_th, t.TextBox_td}
+                       Assert.True(box.Visible)
+                       Assert.Equal(New Drawing.Size(box.Location - New Drawing.Size(t.TextBox_table.Location)), onScreen(box) - onScreen(t.TextBox_table))
+                   Next
+                   t.TextBox_tr.Text = "row" : t.TextBox_th0.Text = "head" : t.TextBox_th.Text = "left" : t.TextBox_td.Text = "cell"
+                   Dim html As String = Lines("<table>", "|<tr class=""row"">", "||<th class=""head"">a</th>", "||<th class=""head"">b</th>", "|</tr>",
+                                              "|<tr class=""row"">", "||<th class=""left"">c</th>", "||<td class=""cell"">d</td>", "|</tr>", "</table>")
+                   Assert.True(UI.WaitFor(Function() Module1.Form_結果.TextBox1.Text = html), Module1.Form_結果.TextBox1.Text)
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub HeaderRowLeftColumnClassesAndNumbering()
         UI.Run(Sub()
                    Dim fm As Form作業 = UI.Main()
