@@ -85,6 +85,7 @@ Public Class ClassDATA
     Public Sub 挿入(ix As Integer)
         Dim Row As DataRow = Me.Dt.NewRow
         Me.Dt.Rows.Add(Row)
+        行数 += 1
         ' Moves values down one row from the end to ix, then blanks ix. For example, A,B,C with
         ' ix=1 gives A,"",B,C.
         For irow As Integer = Me.Dt.Rows.Count - 2 To ix Step -1
@@ -101,6 +102,7 @@ Public Class ClassDATA
         Me.Dt.Rows(ix).Delete()
         ' Removes the row at once instead of leaving it marked Deleted.
         Me.Dt.AcceptChanges()
+        行数 -= 1
     End Sub
 
 

@@ -101,6 +101,7 @@ Public Class Form_BR
     ''' Typing in the text boxes passes 500 ms instead of 50 to wait for a pause.
     ''' </summary>
     Public Sub 結果要請(Optional ByVal inter As Integer = 50)
+        Timer1.Stop()
         Timer1.Interval = inter
         Timer1.Start()
     End Sub

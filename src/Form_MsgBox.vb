@@ -50,9 +50,9 @@ Public Class Form_MsgBox
             For Each line As String In lines
                 ' 　は幅を取るための調整用スペース文字
                 Dim width As Integer = TextRenderer.MeasureText(line & "　", font).Width
-                ' 一行の高さを計算
+                ' 一行の高さを計算。空行も　で一行分の高さになる
 
-                sum_lineheight += TextRenderer.MeasureText(line, font).Height
+                sum_lineheight += TextRenderer.MeasureText(line & "　", font).Height
                 maxwidth = Math.Max(maxwidth, width)
 
             Next

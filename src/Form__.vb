@@ -18,12 +18,10 @@ Public Class Form作業
         Dim Gn行番号 As Integer
         Public Function 処理(ByVal text As String, _
                              ByVal 実行種別 As Integer) As String
-            Dim txt改行後文字 As String = ""
             ' A trailing CrLf is removed before splitting so it does not become an extra empty
-            ' line that would get a number or a leading space. It is appended again after the
-            ' loop.
+            ' line that would get a number or a leading space. The loop's CrLf after the last
+            ' line stands for it.
             If Strings.Right(text, 2) = vbCrLf Then
-                txt改行後文字 = vbCrLf
                 text = Strings.Left(text, Len(text) - 2)
             End If
             Dim sb As New System.Text.StringBuilder
@@ -42,7 +40,6 @@ Public Class Form作業
                 ' ends with a line break.
                 sb.Append(L & vbCrLf)
             Next
-            sb.Append(txt改行後文字)
             Return sb.ToString
         End Function
 #Region "行番号付加"
@@ -795,8 +792,9 @@ Public Class Form作業
     '各行先頭文字付加
     Private Function 各行先頭文字付加(ByVal s As String, ByVal 文字 As String) As String
         ' Example with a tab: "a" CrLf "b" becomes tab "a" CrLf tab "b".
+        ' A trailing CrLf starts no line, so the 文字 put after it is taken off again.
         s = 文字 & Replace(s, vbCrLf, vbCrLf & 文字)
-        If Strings.Right(s, 1) = 文字 Then s = Strings.Left(s, Len(s) - 1)
+        If Strings.Right(s, Len(文字) + 2) = vbCrLf & 文字 Then s = Strings.Left(s, Len(s) - Len(文字))
         Return s
     End Function
     '各行文末文字付加
@@ -1070,7 +1068,8 @@ Public Class Form作業
             chk = text.Substring(i, 1)
             If chk = " " OrElse chk = "　" OrElse chk = vbTab Then 現SelectionAt = i Else Exit For
         Next
-        e1 = 現SelectionAt
+        ' Blanks that run to the end of the text are removed up to the end.
+        e1 = text.Length
         For i As Integer = 現SelectionAt To text.Length - 1
             chk = text.Substring(i, 1)
             If chk = " " OrElse chk = "　" OrElse chk = vbTab Then Continue For

@@ -129,6 +129,7 @@ Public Class Form_設定呼出
             Dim p As String = TextBoxフォルダ.Text
             If System.IO.Directory.Exists(p) Then
                 Module設定.Folder_settings = p
+                ListUp設定()
             End If
         End If
     End Sub

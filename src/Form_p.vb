@@ -37,6 +37,7 @@ Public Class Form_p
     End Sub
 
     Public Sub 結果要請(Optional inter As Integer = 50)
+        Timer1.Stop()
         Timer1.Interval = inter
         Timer1.Start()
     End Sub

@@ -133,6 +133,7 @@ Public Class Form_table
     ''' the preview on every key, and other changes use the 50 ms default.
     ''' </summary>
     Sub 結果要請(Optional ByVal inter As Integer = 50)
+        Timer1.Stop()
         Timer1.Interval = inter
         Timer1.Start()
     End Sub

@@ -172,19 +172,20 @@ Partial Module Module1
     End Function
 
     Private Function MsgShow(ByVal msg As String, ByVal title As String, Optional ByVal okonly As Boolean = False, Optional ByVal isYesNo As Boolean = False) As Boolean
-        Dim fm As New Form_MsgBox
-        With fm
-            .OKonley = okonly
-            .isYesNo = isYesNo
-            .Text = title
-            .TextboxMsg.Text = msg
-            ' Any result other than OK counts as False.
-            If .ShowDialog = DialogResult.OK Then
-                Return True
-            Else
-                Return False
-            End If
-        End With
+        Using fm As New Form_MsgBox
+            With fm
+                .OKonley = okonly
+                .isYesNo = isYesNo
+                .Text = title
+                .TextboxMsg.Text = msg
+                ' Any result other than OK counts as False.
+                If .ShowDialog = DialogResult.OK Then
+                    Return True
+                Else
+                    Return False
+                End If
+            End With
+        End Using
     End Function
 
     Public Sub Help(ByVal htmlFile_WishoutExtention As String)
@@ -200,9 +201,8 @@ Partial Module Module1
             Dim n As Integer = text.IndexOf(区切記号)
             If n >= 0 Then
                 s0 = text.Substring(0, n)
-                ' Only one character after the match is skipped. "a=b=c" split on "=" gives "a"
-                ' and "b=c".
-                s1 = text.Substring(n + 1)
+                ' The whole separator is skipped. "a=b=c" split on "=" gives "a" and "b=c".
+                s1 = text.Substring(n + 区切記号.Length)
                 Return True
             Else
                 ' With no separator the whole text goes to 前半 and 後半 is empty.

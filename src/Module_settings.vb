@@ -135,9 +135,11 @@ Module Module設定
         End If
 
         Dim os() As String = Split(s, vbCrLf)
-        ' A file with fewer than 20 lines throws at the first missing index. The message is shown
-        ' and 設定名 keeps its old value.
+        ' A file with fewer than 20 lines throws on the last line, read first: at its missing index,
+        ' or on the empty text that ends the file. The message is shown and every setting and
+        ' 設定名 keep their old values.
         Try
+            Dim tr一行化 As Boolean = os(設定番号.tr一行化)
             With My.Settings
                 .table_Class名 = os(設定番号.table_Class名)
                 .cn_table = os(設定番号.cn_table)
@@ -158,7 +160,7 @@ Module Module設定
                 .td_連番化 = os(16)
                 .tb_併合 = os(17)
                 .縦連結列指示 = os(18)
-                .tr一行化 = os(19)
+                .tr一行化 = tr一行化
             End With
         Catch ex As Exception
             MsgOK(ex.Message, "Settings Load:" & 設定名)

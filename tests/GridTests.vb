@@ -37,6 +37,14 @@ Public Class GridTests
                    UI.Raise(fm, "OnKeyDown", New KeyEventArgs(Keys.Control Or Keys.S))
                    Assert.Equal(4, grid.DataGridView1.Columns.Count)
                    Assert.Equal("z", cell(0, 3))
+
+                   ' The table behind the grid counts the rows it inserts and deletes.
+                   Dim 表 As New ClassDATA
+                   表.Read参照表("a" & vbCrLf & "b", 1)
+                   表.挿入(0)
+                   Assert.Equal("b", 表.Item(2, 0))
+                   表.削除(0)
+                   Assert.Equal({"b", ""}, {表.Item(1, 0), 表.Item(2, 0)})
                End Sub)
     End Sub
 End Class

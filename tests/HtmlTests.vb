@@ -63,6 +63,10 @@ Public Class HtmlTests
                    li.CheckBox_liクラス名有り.Checked = False
                    li.RadioButton_ul.Checked = True
                    AssertResult("<ul>" & vbCrLf & "<li>x</li>" & vbCrLf & "<li>y</li>" & vbCrLf & "</ul>" & vbCrLf)
+                   ' A text that ends in a line break gives no empty item.
+                   fm.TextBox1.Text = "z" & vbCrLf
+                   li.RadioButton_ol.Checked = True
+                   AssertResult("<ol>" & vbCrLf & "<li>z</li>" & vbCrLf & "</ol>" & vbCrLf)
                End Sub)
     End Sub
 

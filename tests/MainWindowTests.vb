@@ -107,7 +107,7 @@ Public Class MainWindowTests
 
                    fm.TextBox1.Text = "a" & vbCrLf & "  b" & vbCrLf
                    fm.S_行頭空白挿入ToolStripMenuItem.PerformClick()
-                   Assert.Equal("　a" & vbCrLf & "　b" & vbCrLf & vbCrLf, fm.TextBox1.Text)
+                   Assert.Equal("　a" & vbCrLf & "　b" & vbCrLf, fm.TextBox1.Text)
 
                    ' The dialog's defaults number from 1 with 000 and a tab.
                    fm.TextBox1.Text = "a" & vbCrLf & "b"

@@ -94,4 +94,50 @@ Public Class PresetTests
                    Assert.False(IO.File.Exists(PresetPath("gone")))
                End Sub)
     End Sub
+
+    <Fact>
+    Public Sub TypingAnotherFolderListsItsPresetsToLoad()
+        UI.Run(Sub()
+                   Dim fm As Form作業 = UI.Main()
+                   fm.Button_table.PerformClick()
+                   Dim other As String = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), "cliphtml-other")).FullName
+                   My.Settings.cn_td = "far"
+                   UI.Answer(Of Form_保存fileName入力)(Sub(d)
+                                                        d.TextBox1.Text = "far"
+                                                        d.ButtonOK.PerformClick()
+                                                    End Sub)
+                   Module設定.設定保存()
+                   IO.File.Copy(PresetPath("far"), IO.Path.Combine(other, "far.htmlclip"), True)
+                   IO.File.Delete(PresetPath("far"))
+                   IO.File.WriteAllText(PresetPath("near"), "x")
+                   My.Settings.cn_td = "changed"
+                   Dim listed() As Object = Nothing
+                   UI.Answer(Of Form_設定呼出)(Sub(list)
+                                                    list.TextBoxフォルダ.Text = other
+                                                    listed = list.ListBox1.Items.Cast(Of Object)().ToArray()
+                                                    list.ListBox1.SelectedItem = "far"
+                                                    list.Button設定呼出.PerformClick()
+                                                    If list.Visible Then list.Close()
+                                                End Sub)
+                   UI.Open(Of Form_table)().Button設定呼出.PerformClick()
+                   Assert.Equal({"far"}, listed)
+                   Assert.Equal("far", My.Settings.cn_td)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub MessageBoxGivesABlankLineItsHeight()
+        UI.Run(Sub()
+                   UI.Main()
+                   Dim heights As New List(Of Integer)
+                   For Each msg As String In {"a" & vbCrLf & "b" & vbCrLf & "c", "a" & vbCrLf & vbCrLf & "c"}
+                       UI.Answer(Of Form_MsgBox)(Sub(m)
+                                                     heights.Add(m.Height)
+                                                     m.ButtonOK.PerformClick()
+                                                 End Sub)
+                       Module1.MsgOK(msg, "t")
+                   Next
+                   Assert.Equal(heights(0), heights(1))
+               End Sub)
+    End Sub
 End Class

@@ -47,7 +47,7 @@ Public Class TableTests
                    t.TextBox_tr.Text = "row" : t.TextBox_th0.Text = "head" : t.TextBox_th.Text = "left" : t.TextBox_td.Text = "cell"
                    Dim html As String = Lines("<table>", "|<tr class=""row"">", "||<th class=""head"">a</th>", "||<th class=""head"">b</th>", "|</tr>",
                                               "|<tr class=""row"">", "||<th class=""left"">c</th>", "||<td class=""cell"">d</td>", "|</tr>", "</table>")
-                   Assert.True(UI.WaitFor(Function() Module1.Form_結果.TextBox1.Text = html), Module1.Form_結果.TextBox1.Text)
+                   Assert.True(UI.WaitFor(Function() Module1.Form_結果isOpen AndAlso Module1.Form_結果.TextBox1.Text = html), Module1.Form_結果.TextBox1.Text)
                End Sub)
     End Sub
 
