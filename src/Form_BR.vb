@@ -19,7 +19,7 @@ Public Class Form_BR
     End Sub
 
     Private Sub Form_BR_Activated(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Activated
-        規定処理 = 1
+        規定処理 = 規定form.br
     End Sub
 
     Private Sub Form_BR_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed

@@ -21,7 +21,7 @@ Public Class Form_LI
     End Sub
 
     Private Sub Form_LI_Activated(sender As Object, e As System.EventArgs) Handles MyBase.Activated
-        規定処理 = 3
+        規定処理 = 規定form.li
     End Sub
 
     Private Sub Form_LI_FormClosed(sender As Object, e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed

@@ -204,9 +204,8 @@ Public Class Form作業
         End If
     End Sub
     Private Sub TableData更新()
-        ' Only the table job (規定処理 4) feeds the table data form here, while 適用 refreshes it for
-        ' any job.
-        If 規定処理 = 4 AndAlso IsOpenFormTableData Then
+        ' Only the table job feeds the table data form here, while 適用 refreshes it for any job.
+        If 規定処理 = 規定form.table AndAlso IsOpenFormTableData Then
             Me.FormTableData.TsvText = GetCrLfText(TextBox1.Text)
             Me.FormTableData.Read表()
         End If
@@ -214,28 +213,27 @@ Public Class Form作業
 
 
     Private Sub 結果要請()
-        ' 規定処理 picks the target sub form: 1 br, 2 p, 3 li, 4 table. Other values do nothing, as
-        ' does a closed target form.
+        ' 規定処理 picks the target sub form. Other values do nothing, as does a closed target form.
         Select Case 規定処理
-            Case 1
+            Case 規定form.br
                 If FormBRisOpen Then Me.FormBR.結果要請(50)
-            Case 2
+            Case 規定form.p
                 If FormPisOpen Then Me.FormP.結果要請(50)
-            Case 3
+            Case 規定form.li
                 If FormLIisOpen Then Me.FormLI.結果要請(50)
-            Case 4
+            Case 規定form.table
                 If FormTableisOpen Then Me.FormTable.結果要請(50)
         End Select
     End Sub
     Public Sub 結果表示()
         Select Case 規定処理
-            Case 1
+            Case 規定form.br
                 If FormBRisOpen Then Me.FormBR.結果表示()
-            Case 2
+            Case 規定form.p
                 If FormPisOpen Then Me.FormP.結果表示()
-            Case 3
+            Case 規定form.li
                 If FormLIisOpen Then Me.FormLI.結果表示()
-            Case 4
+            Case 規定form.table
                 If FormTableisOpen Then Me.FormTable.結果表示()
         End Select
     End Sub

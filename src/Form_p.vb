@@ -10,7 +10,7 @@ Public Class Form_p
 
     Private Sub Form_p_Activated(sender As Object, e As System.EventArgs) Handles MyBase.Activated
 
-        規定処理 = 2
+        規定処理 = 規定form.p
 
     End Sub
 

@@ -13,7 +13,7 @@ Public Class Form_table
     End Sub
 
     Private Sub Form_table_Activated(sender As Object, e As EventArgs) Handles Me.Activated
-        規定処理 = 4
+        規定処理 = 規定form.table
     End Sub
 
     ''' <summary>

@@ -11,7 +11,7 @@ Partial Module Module1
         li
         table
     End Enum
-    Public 規定処理 As Integer = 0
+    Public 規定処理 As 規定form = 規定form.No
 
     Public 外部actived As Boolean
 
