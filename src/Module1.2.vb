@@ -167,7 +167,7 @@ Partial Module Module1
         MsgShow(msg, title, True)
     End Sub
 
-    Public Function MsgIsYes(ByVal msg As String, ByVal title As String)
+    Public Function MsgIsYes(ByVal msg As String, ByVal title As String) As Boolean
         Return MsgShow(msg, title, , True)
     End Function
 

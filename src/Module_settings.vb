@@ -50,8 +50,8 @@ Module Module設定
     End Sub
 
     Private Sub 設定保存(ByVal 保存名 As String)
-        ' Twenty slots, indexes 0 to 19, one per 設定番号 before count.
-        Dim s(19) As String
+        ' One slot per 設定番号 before count.
+        Dim s(設定番号.count - 1) As String
         s(設定番号.table_Class名) = My.Settings.table_Class名
         s(設定番号.cn_table) = My.Settings.cn_table
         s(設定番号.tr_Class名) = My.Settings.tr_Class名
@@ -65,26 +65,24 @@ Module Module設定
         s(設定番号.td_左端はth) = My.Settings.td_左端はth
         s(設定番号.th_Class名) = My.Settings.th_Class名
         s(設定番号.cn_th) = My.Settings.cn_th
-        ' Literal indexes equal the enum values: td_Class名 is 13, cn_td is 14, up to tr一行化 at 19.
-        s(14) = My.Settings.cn_td
-        s(13) = My.Settings.td_Class名
-        s(15) = My.Settings.横連結
-        s(16) = My.Settings.td_連番化
-        s(17) = My.Settings.tb_併合
-        s(18) = My.Settings.縦連結列指示
-        s(19) = My.Settings.tr一行化
+        s(設定番号.cn_td) = My.Settings.cn_td
+        s(設定番号.td_Class名) = My.Settings.td_Class名
+        s(設定番号.横連結) = My.Settings.横連結
+        s(設定番号.td_連番化) = My.Settings.td_連番化
+        s(設定番号.tb_併合) = My.Settings.tb_併合
+        s(設定番号.縦連結列指示) = My.Settings.縦連結列指示
+        s(設定番号.tr一行化) = My.Settings.tr一行化
 
         Dim saveObj As New Save設定
-        For i As Integer = 0 To 19
+        For i As Integer = 0 To 設定番号.count - 1
             saveObj.Add(s(i))
         Next
 
         ' An empty name saves as "default".
         If 保存名 = "" Then 保存名 = "default"
         Dim savePath As String = Get設定filePath(保存名)
-        ' Not binds looser than =, so the last test means the user answered OK. The prompt appears
-        ' only when another preset's file already exists.
-        If My.Settings.設定名 = 保存名 OrElse Not File.Exists(savePath) OrElse Not MsgIsYes(保存名 & vbCrLf & My.Resources.設定が既にあります上書きしますか, My.Resources.設定保存確認) = False Then
+        ' The prompt appears only when another preset's file already exists.
+        If My.Settings.設定名 = 保存名 OrElse Not File.Exists(savePath) OrElse MsgIsYes(保存名 & vbCrLf & My.Resources.設定が既にあります上書きしますか, My.Resources.設定保存確認) Then
             ' TextWrite reports its own error. The current name changes only after a successful
             ' write.
             If saveObj.Write(savePath) Then
@@ -154,12 +152,12 @@ Module Module設定
                 .td_左端はth = os(設定番号.td_左端はth)
                 .th_Class名 = os(設定番号.th_Class名)
                 .cn_th = os(設定番号.cn_th)
-                .td_Class名 = os(13)
-                .cn_td = os(14)
-                .横連結 = os(15)
-                .td_連番化 = os(16)
-                .tb_併合 = os(17)
-                .縦連結列指示 = os(18)
+                .td_Class名 = os(設定番号.td_Class名)
+                .cn_td = os(設定番号.cn_td)
+                .横連結 = os(設定番号.横連結)
+                .td_連番化 = os(設定番号.td_連番化)
+                .tb_併合 = os(設定番号.tb_併合)
+                .縦連結列指示 = os(設定番号.縦連結列指示)
                 .tr一行化 = tr一行化
             End With
         Catch ex As Exception
