@@ -38,10 +38,10 @@ Public Class Form_設定呼出
     End Sub
     Private Sub ListUp設定()
         ' Directory.GetFiles throws if the folder does not exist.
-        Dim filename() As String = System.IO.Directory.GetFiles(Module設定.Folder_settings, "*.htmlclip")
+        Dim filename() As String = System.IO.Directory.GetFiles(Module設定.Folder_settings, "*" & 設定拡張子)
         ListBox1.Items.Clear()
         For Each f As String In filename
-            ' Items hold the name without the extension; 削除 adds ".htmlclip" back to rebuild the
+            ' Items hold the name without the extension; 削除 adds 設定拡張子 back to rebuild the
             ' path.
             ListBox1.Items.Add(IO.Path.GetFileNameWithoutExtension(f))
         Next
@@ -62,7 +62,7 @@ Public Class Form_設定呼出
         Dim settingname As String = ListBox1.SelectedItem
         Dim mes As String = My.Resources.設定削除 & ":" & settingname
         If MsgIsOk(mes, My.Resources.設定削除) = True Then
-            Dim filename As String = IO.Path.Combine(Module設定.Folder_settings, settingname & ".htmlclip")
+            Dim filename As String = IO.Path.Combine(Module設定.Folder_settings, settingname & 設定拡張子)
             Try
                 ' Goes to the recycle bin. On failure the message is shown and the list is still
                 ' refreshed.
@@ -175,7 +175,7 @@ Public Class Form_設定呼出
         Dim d As String = DragDropGetPath(e)
         Dim ext As String = IO.Path.GetExtension(d).ToLower
         Select Case ext
-            Case ".htmlclip"
+            Case 設定拡張子
                 folder = IO.Path.GetDirectoryName(d)
                 settingname = IO.Path.GetFileNameWithoutExtension(d)
             ' A folder whose name contains a dot gets an extension and falls into Case Else, so it

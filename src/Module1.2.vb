@@ -106,7 +106,7 @@ Partial Module Module1
         If e.Data.GetDataPresent(DataFormats.FileDrop) Then
             Dim ext As String = GetExtension(DragDropGetPath(e)).ToLower
             ' An empty extension also accepts folders and files without an extension.
-            If ext = ".htmlclip" OrElse ext = "" Then
+            If ext = 設定拡張子 OrElse ext = "" Then
                 e.Effect = DragDropEffects.Copy
                 Exit Sub
             End If
