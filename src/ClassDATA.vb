@@ -60,7 +60,7 @@ Public Class ClassDATA
         Me.Dt.Columns.Clear()
         For i = 0 To 列数 - 1
             Dim colName = NtoAA(i)
-            Me.Dt.Columns.Add(colName, System.Type.GetType("System.String"))
+            Me.Dt.Columns.Add(colName, GetType(String))
         Next
     End Sub
 

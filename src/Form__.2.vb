@@ -1,16 +1,14 @@
 Public Class Form設定
 
     Private Sub Button_TextFont_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_TextFont.Click
-        Dim f = FontDialog1
-        f.Font = Button_TextFont.Font
+        FontDialog1.Font = Button_TextFont.Font
         ' The dialog result is ignored, so Cancel keeps the font the dialog started with.
-        f.ShowDialog()
+        FontDialog1.ShowDialog()
 
         ' Font is bound to the TextFont setting, so this also changes the result text box font.
-        Button_TextFont.Font = f.Font
+        Button_TextFont.Font = FontDialog1.Font
 
         setButton_TextFont()
-        f = Nothing
 
         br設定()
     End Sub

@@ -408,18 +408,18 @@ Public Class Form作業
         '全部変換だと漢字を落としてしまう
         Dim sb As New System.Text.StringBuilder
         Dim Str As String
-        Dim i, k, Code, n, Nxt As Integer
+        Dim i, カナ下限, カナ上限, n, Nxt As Integer
         Dim hantei, FlgNarrow As Boolean
         Nxt = 1
         FlgNarrow = False
-        k = &HFF61 'strconv(半角カナ)と同じだが、ﾞ、ﾟも全角に修正してしまう
-        Code = &HFF9F 'それではと文字コードによるチェック、(入力時にはパスされず注意)
+        カナ下限 = &HFF61 'strconv(半角カナ)と同じだが、ﾞ、ﾟも全角に修正してしまう
+        カナ上限 = &HFF9F 'それではと文字コードによるチェック、(入力時にはパスされず注意)
         Str = GetText()
         For i = 1 To Len(Str)
-            n = AscW(CChar(Mid(Str, i, 1)))
+            n = AscW(Mid(Str, i, 1))
             ' The voiced marks ﾞ and ﾟ lie inside this range, so they stay in the same run as the
             ' kana before them and are converted together.
-            hantei = n >= k And n <= Code
+            hantei = n >= カナ下限 And n <= カナ上限
             If FlgNarrow Then
                 If hantei = False Then
                     sb.Append(StrConv(Mid(Str, Nxt, i - Nxt), vbWide))
@@ -450,15 +450,13 @@ Public Class Form作業
     Private Sub 英数半角化()
         Dim sb As New System.Text.StringBuilder
         Dim Str As String
-        Dim i, k, Code As Integer
+        Dim i, Code As Integer
         Dim c As Char
-        Code = &HFF01
-        k = &HFF5A
         Str = GetText()
         For i = 1 To Len(Str)
             c = Mid(Str, i, 1)
             Code = AscW(c)
-            If Code >= &HFF01 And Code <= k Then c = StrConv(c, vbNarrow)
+            If Code >= &HFF01 And Code <= &HFF5A Then c = StrConv(c, vbNarrow)
             sb.Append(c)
         Next
         Str = sb.ToString
@@ -469,11 +467,11 @@ Public Class Form作業
     Private Sub 行連結()
         Dim sb As New System.Text.StringBuilder
         Dim a() As String = Split(GetText, vbCrLf)
-        Dim bxc As Integer
+        Dim last As Integer
         Dim b As String
         Dim c As String
-        bxc = a.Length - 1
-        For i As Integer = 0 To bxc - 1
+        last = a.Length - 1
+        For i As Integer = 0 To last - 1
             b = ""
             c = Mid(a(i + 1), 1, 1)
             If c = " " OrElse c = "　" OrElse c = vbTab Then
@@ -483,7 +481,7 @@ Public Class Form作業
             End If
             sb.Append(a(i) & b)
         Next
-        If bxc >= 0 Then sb.Append(a(bxc))
+        If last >= 0 Then sb.Append(a(last))
         DispSet(sb.ToString)
     End Sub
 
@@ -735,24 +733,24 @@ Public Class Form作業
     ''' </summary>
     Private Sub 縦連結列set(ByRef 縦連結列() As Boolean)
         Dim txt As String = My.Settings.縦連結列指示.Trim
-        Dim bxc As Integer
+        Dim last As Integer
         Dim a() As String
         Dim b As Integer
         Dim n As Integer
         If txt = "*" OrElse txt = "" Then
-            bxc = 縦連結列.Length - 1
-            For n = 0 To bxc
+            last = 縦連結列.Length - 1
+            For n = 0 To last
                 縦連結列(n) = True
             Next
             Exit Sub
         End If
         a = Split(txt, ",")
-        bxc = 縦連結列.Length - 1
-        For n = 0 To bxc
+        last = 縦連結列.Length - 1
+        For n = 0 To last
             縦連結列(n) = False
         Next
-        bxc = a.Length - 1
-        For n = 0 To bxc
+        last = a.Length - 1
+        For n = 0 To last
             ' Val reads leading digits only, so "2a" counts as 2 and an entry without digits
             ' counts as 0.
             b = Val(a(n))
