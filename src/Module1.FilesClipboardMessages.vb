@@ -98,8 +98,7 @@ Partial Module Module1
     End Function
 
     Public Function GetStylePath(ByVal file As String) As String
-        ' The "styles" folder name matches StyleDir.
-        Return Combine(My.Application.Info.DirectoryPath, "styles\" & file)
+        Return Combine(My.Application.Info.DirectoryPath, StyleDir & "\" & file)
     End Function
 
     Public Sub DragEnterSub(ByVal e As DragEventArgs)
