@@ -42,7 +42,7 @@ Public Class Form結果表示
     Function getStyleText() As String
         ' The style file is chosen by tag name under the program folder; for example, tag "pre"
         ' reads styles\pre.txt.
-        getStyleText = TextRead(System.IO.Path.Combine(My.Application.Info.DirectoryPath, StyleDir & "\" & TagName & ".txt"))
+        getStyleText = StyleRead(TagName)
     End Function
 
 #End Region

@@ -62,7 +62,7 @@ Public Class Form_設定呼出
         Dim settingname As String = ListBox1.SelectedItem
         Dim mes As String = My.Resources.設定削除 & ":" & settingname
         If MsgIsOk(mes, My.Resources.設定削除) = True Then
-            Dim filename As String = IO.Path.Combine(Module設定.Folder_settings, settingname & 設定拡張子)
+            Dim filename As String = Get設定filePath(settingname)
             Try
                 ' Goes to the recycle bin. On failure the message is shown and the list is still
                 ' refreshed.

@@ -104,7 +104,7 @@ Module Module設定
         End Function
     End Class
 
-    Private Function Get設定filePath(ByVal 設定名 As String) As String
+    Public Function Get設定filePath(ByVal 設定名 As String) As String
         Return Path.Combine(Folder_settings, 設定名 & 設定拡張子)
     End Function
 
@@ -123,7 +123,7 @@ Module Module設定
         If Mid(設定名, 2, 1) = ":" Then
             settingFile = 設定名
         Else
-            settingFile = Path.Combine(Folder_settings, 設定名 & 設定拡張子)
+            settingFile = Get設定filePath(設定名)
         End If
 
         Dim s As String = TextRead(settingFile)
