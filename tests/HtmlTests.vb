@@ -1,28 +1,21 @@
 Public Class HtmlTests
-    ''' <summary>Waits for the result window to show the given markup, then checks the clipboard.</summary>
-    Private Shared Sub AssertResult(ByVal html As String)
-        Assert.True(UI.WaitFor(Function() Module1.Form_結果isOpen AndAlso Module1.Form_結果.TextBox1.Text = html),
-                    If(Module1.Form_結果isOpen, Module1.Form_結果.TextBox1.Text, "no result window"))
-        Assert.Equal(html, Clipboard.GetText())
-    End Sub
-
     <Fact>
     Public Sub BrWithWrapperClassLineStartAndTag()
         UI.Run(Sub()
                    Dim fm As Form作業 = UI.Main()
                    fm.TextBox1.Text = "a" & vbCrLf & " b"
                    fm.Button_BR.PerformClick()
-                   AssertResult("a<br>" & vbCrLf & " b<br>")
+                   UI.AssertResult("a<br>" & vbCrLf & " b<br>")
                    Dim br As Form_BR = UI.Open(Of Form_BR)()
                    Assert.Equal(2, br.ComboBox_BR種別.Items.Count)
                    br.RadioButton_div付加.Checked = True
                    br.TextBox_Class名.Text = "c"
                    br.CheckBox_先頭空白.Checked = True
                    br.ComboBox_BR種別.SelectedIndex = 1
-                   AssertResult("<div class=""c"">" & vbCrLf & "　a<br />" & vbCrLf & "　b<br />" & vbCrLf & "</div>" & vbCrLf)
+                   UI.AssertResult("<div class=""c"">" & vbCrLf & "　a<br />" & vbCrLf & "　b<br />" & vbCrLf & "</div>" & vbCrLf)
                    br.CheckBox_Class名.Checked = False
                    br.RadioButton_p付加.Checked = True
-                   AssertResult("<p>" & vbCrLf & "　a<br />" & vbCrLf & "　b<br />" & vbCrLf & "</p>" & vbCrLf)
+                   UI.AssertResult("<p>" & vbCrLf & "　a<br />" & vbCrLf & "　b<br />" & vbCrLf & "</p>" & vbCrLf)
                End Sub)
     End Sub
 
@@ -34,7 +27,7 @@ Public Class HtmlTests
                    fm.ButtonClip貼り付け.PerformClick()
                    Assert.Equal("ClipHtml - 4 文字   2 行", fm.Text)
                    fm.Button_BR.PerformClick()
-                   AssertResult("a<br>" & vbCrLf & "b<br>")
+                   UI.AssertResult("a<br>" & vbCrLf & "b<br>")
                End Sub)
     End Sub
 
@@ -44,29 +37,29 @@ Public Class HtmlTests
                    Dim fm As Form作業 = UI.Main()
                    fm.TextBox1.Text = "a&b" & vbCrLf & """<c>""①"
                    UI.Raise(fm, "OnKeyDown", New KeyEventArgs(Keys.Control Or Keys.P))
-                   AssertResult("<p>a&amp;b</p>" & vbCrLf & "<p>&quot;&lt;c&gt;&quot;&#9312;</p>")
+                   UI.AssertResult("<p>a&amp;b</p>" & vbCrLf & "<p>&quot;&lt;c&gt;&quot;&#9312;</p>")
                    Dim p As Form_p = UI.Open(Of Form_p)()
                    p.CheckBox_div付加.Checked = True
                    p.TextBox_Class名.Text = "c"
-                   AssertResult("<div class=""c"">" & vbCrLf & "<p>a&amp;b</p>" & vbCrLf & "<p>&quot;&lt;c&gt;&quot;&#9312;</p>" & vbCrLf & "</div>" & vbCrLf)
+                   UI.AssertResult("<div class=""c"">" & vbCrLf & "<p>a&amp;b</p>" & vbCrLf & "<p>&quot;&lt;c&gt;&quot;&#9312;</p>" & vbCrLf & "</div>" & vbCrLf)
 
                    fm.TextBox1.Text = "x" & vbCrLf & "y"
                    fm.Button_LI.PerformClick()
                    Assert.Empty(Application.OpenForms.OfType(Of Form_p)())
-                   AssertResult("<li>x</li>" & vbCrLf & "<li>y</li>")
+                   UI.AssertResult("<li>x</li>" & vbCrLf & "<li>y</li>")
                    Dim li As Form_LI = UI.Open(Of Form_LI)()
                    ' The result window belongs to the open option window, not to the closed one.
                    Assert.Same(li, Module1.Form_結果.Owner)
                    li.RadioButton_ol.Checked = True
                    li.TextBox_Class名.Text = "n"
-                   AssertResult("<ol class=""n"">" & vbCrLf & "<li>x</li>" & vbCrLf & "<li>y</li>" & vbCrLf & "</ol>" & vbCrLf)
+                   UI.AssertResult("<ol class=""n"">" & vbCrLf & "<li>x</li>" & vbCrLf & "<li>y</li>" & vbCrLf & "</ol>" & vbCrLf)
                    li.CheckBox_liクラス名有り.Checked = False
                    li.RadioButton_ul.Checked = True
-                   AssertResult("<ul>" & vbCrLf & "<li>x</li>" & vbCrLf & "<li>y</li>" & vbCrLf & "</ul>" & vbCrLf)
+                   UI.AssertResult("<ul>" & vbCrLf & "<li>x</li>" & vbCrLf & "<li>y</li>" & vbCrLf & "</ul>" & vbCrLf)
                    ' A text that ends in a line break gives no empty item.
                    fm.TextBox1.Text = "z" & vbCrLf
                    li.RadioButton_ol.Checked = True
-                   AssertResult("<ol>" & vbCrLf & "<li>z</li>" & vbCrLf & "</ol>" & vbCrLf)
+                   UI.AssertResult("<ol>" & vbCrLf & "<li>z</li>" & vbCrLf & "</ol>" & vbCrLf)
                End Sub)
     End Sub
 
@@ -76,7 +69,7 @@ Public Class HtmlTests
                    Dim fm As Form作業 = UI.Main()
                    fm.TextBox1.Text = "a"
                    fm.Button_BR.PerformClick()
-                   AssertResult("a<br>")
+                   UI.AssertResult("a<br>")
                    Dim result As Form結果表示 = Module1.Form_結果
                    Clipboard.SetText("other")
                    result.Buttonコピー.PerformClick()

@@ -17,14 +17,12 @@ Public Class TableTests
                    UI.Raise(fm, "OnKeyDown", New KeyEventArgs(Keys.Control Or Keys.T))
                    Dim html As String = Lines("<table>", "|<tr>", "||<th>名前</th>", "||<td>点</td>", "|</tr>",
                                               "|<tr>", "||<th>山田</th>", "||<td>a&lt;b</td>", "|</tr>", "</table>")
-                   Assert.True(UI.WaitFor(Function() Module1.Form_結果isOpen AndAlso Module1.Form_結果.TextBox1.Text = html))
-                   Assert.Equal(html, Clipboard.GetText())
+                   UI.AssertResult(html)
                    Assert.Equal(7, UI.Open(Of Form_table)().ComboBox縦連結.Items.Count)
 
                    UI.Open(Of Form_table)().CheckBox先頭行はth.Checked = True
                    html = html.Replace("<td>点</td>", "<th>点</th>")
-                   Assert.True(UI.WaitFor(Function() Module1.Form_結果.TextBox1.Text = html))
-                   Assert.Equal(html, Clipboard.GetText())
+                   UI.AssertResult(html)
                End Sub)
     End Sub
 
@@ -47,7 +45,7 @@ Public Class TableTests
                    t.TextBox_tr.Text = "row" : t.TextBox_th0.Text = "head" : t.TextBox_th.Text = "left" : t.TextBox_td.Text = "cell"
                    Dim html As String = Lines("<table>", "|<tr class=""row"">", "||<th class=""head"">a</th>", "||<th class=""head"">b</th>", "|</tr>",
                                               "|<tr class=""row"">", "||<th class=""left"">c</th>", "||<td class=""cell"">d</td>", "|</tr>", "</table>")
-                   Assert.True(UI.WaitFor(Function() Module1.Form_結果isOpen AndAlso Module1.Form_結果.TextBox1.Text = html), Module1.Form_結果.TextBox1.Text)
+                   UI.AssertResult(html)
                End Sub)
     End Sub
 

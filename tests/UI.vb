@@ -48,6 +48,13 @@ Public Module UI
         Return False
     End Function
 
+    ''' <summary>Waits for the result window to show the given markup, then checks the clipboard.</summary>
+    Public Sub AssertResult(ByVal html As String)
+        Assert.True(WaitFor(Function() Module1.Form_結果isOpen AndAlso Module1.Form_結果.TextBox1.Text = html),
+                    If(Module1.Form_結果isOpen, Module1.Form_結果.TextBox1.Text, "no result window"))
+        Assert.Equal(html, Clipboard.GetText())
+    End Sub
+
     ''' <summary>Answers the next modal window of type T, as a user would, once it is up.</summary>
     Public Sub Answer(Of T As Form)(ByVal reply As Action(Of T))
         Answer(Function(f) TypeOf f Is T, Sub(f) reply(DirectCast(f, T)))
